@@ -12,14 +12,16 @@ URL=http://127.0.0.1:8093/Indent/DeptIssueKitMarkingDetails.aspx
 start() {
     dotnet build src -nologo -v q
     mkdir -p $RUN
+    new=
     if [ ! -d $RUN/pg ]; then
         install -d -o postgres $RUN/pg
         runuser -u postgres -- $PG/initdb -D $RUN/pg -U postgres -A trust >/dev/null
-        runuser -u postgres -- $PG/pg_ctl -D $RUN/pg -o "-h 127.0.0.1 -p 55432 -k $RUN/pg" -l $RUN/pg/log -w start >/dev/null
+        new=1
+    fi
+    runuser -u postgres -- $PG/pg_ctl -D $RUN/pg -o "-h 127.0.0.1 -p 55432 -k $RUN/pg" -l $RUN/pg/log -w start >/dev/null
+    if [ -n "$new" ]; then
         psql -h 127.0.0.1 -p 55432 -U postgres -q -c "CREATE DATABASE stores"
         psql -h 127.0.0.1 -p 55432 -U postgres -q -d stores -v ON_ERROR_STOP=1 -f db/schema.sql
-    else
-        runuser -u postgres -- $PG/pg_ctl -D $RUN/pg -o "-h 127.0.0.1 -p 55432 -k $RUN/pg" -l $RUN/pg/log -w start >/dev/null
     fi
     setsid fastcgi-mono-server4 /applications=/:$APP/src/ /socket=tcp:127.0.0.1:9093 >$RUN/fastcgi.log 2>&1 &
     echo $! >$RUN/fastcgi.pid
