@@ -57,25 +57,24 @@ Public Class PageTests
 
     ' Puts the issue into the database anew, with two child lines that are not marked.
     Private Shared Sub PutIssue(ByVal issueNo As String)
-        Using con As New NpgsqlConnection(ConfigurationManager.ConnectionStrings("Stores").ConnectionString)
-            con.Open()
-            Using cmd As New NpgsqlCommand("DELETE FROM kit_issue_child WHERE issue_no = @IssueNo; DELETE FROM kit_issue WHERE issue_no = @IssueNo; " &
-                    "INSERT INTO kit_issue VALUES (@IssueNo, '2026-12-01 10:30', 'Main Theatre', 'Dressing Kit'); " &
-                    "INSERT INTO kit_issue_child VALUES (@IssueNo, 'KI', @IssueNo, 1, 'IT001', 1, 'Gauze Swab', 'Consumables', 'B12', '2027-06-30', 10, 2.50), " &
-                    "(@IssueNo, 'KI', @IssueNo, 2, 'IT002', 1, 'Crepe Bandage', 'Consumables', 'B77', '2028-01-15', 2, 45.00)", con)
-                cmd.Parameters.AddWithValue("IssueNo", issueNo)
-                cmd.ExecuteNonQuery()
-            End Using
-        End Using
+        QueryIssue("DELETE FROM kit_issue_child WHERE issue_no = @IssueNo; DELETE FROM kit_issue WHERE issue_no = @IssueNo; " &
+            "INSERT INTO kit_issue VALUES (@IssueNo, '2026-12-01 10:30', 'Main Theatre', 'Dressing Kit'); " &
+            "INSERT INTO kit_issue_child VALUES (@IssueNo, 'KI', @IssueNo, 1, 'IT001', 1, 'Gauze Swab', 'Consumables', 'B12', '2027-06-30', 10, 2.50), " &
+            "(@IssueNo, 'KI', @IssueNo, 2, 'IT002', 1, 'Crepe Bandage', 'Consumables', 'B77', '2028-01-15', 2, 45.00)", issueNo)
     End Sub
 
     ' The item codes of the issue's marked lines, comma-separated.
     Private Shared Function MarkedItems(ByVal issueNo As String) As String
+        Return Convert.ToString(QueryIssue("SELECT string_agg(it_code, ',' ORDER BY it_code) FROM kit_issue_child WHERE issue_no = @IssueNo AND itc_marked", issueNo))
+    End Function
+
+    ' Runs the SQL on the site's database with @IssueNo set, and returns its first value.
+    Private Shared Function QueryIssue(ByVal sql As String, ByVal issueNo As String) As Object
         Using con As New NpgsqlConnection(ConfigurationManager.ConnectionStrings("Stores").ConnectionString)
             con.Open()
-            Using cmd As New NpgsqlCommand("SELECT string_agg(it_code, ',' ORDER BY it_code) FROM kit_issue_child WHERE issue_no = @IssueNo AND itc_marked", con)
+            Using cmd As New NpgsqlCommand(sql, con)
                 cmd.Parameters.AddWithValue("IssueNo", issueNo)
-                Return Convert.ToString(cmd.ExecuteScalar())
+                Return cmd.ExecuteScalar()
             End Using
         End Using
     End Function
