@@ -579,7 +579,7 @@ Namespace ASP
             btn.Text = " Save "
             btn.CssClass = "NewButton"
             DirectCast(btn, IAttributeAccessor).SetAttribute("Style", "padding: 5px;" & vbCrLf & "                    height: 37px; width: 100px;")
-            btn.TabIndex = CShort(4)
+            btn.TabIndex = 4
             Return btn
         End Function
 
